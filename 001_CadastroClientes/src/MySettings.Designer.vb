@@ -1,6 +1,7 @@
 Option Strict On
 Option Explicit On
 
+Namespace My
 
 <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(), _
  Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "10.0.0.0"), _
@@ -53,3 +54,14 @@ Partial Friend NotInheritable Class MySettings
         End Get
     End Property
 End Class
+
+<Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+Friend Module MySettingsProperty
+
+    Friend ReadOnly Property Settings() As Global.CadastroClientes.My.MySettings
+        Get
+            Return Global.CadastroClientes.My.MySettings.Default
+        End Get
+    End Property
+End Module
+End Namespace

@@ -1,0 +1,21 @@
+Option Strict Off
+Option Explicit On
+
+Namespace My
+
+    'Started by the Main that the compiler supplies for MyType WindowsForms.
+    Partial Friend Class MyApplication
+
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.CadastroClientes.FormClientes
+        End Sub
+    End Class
+End Namespace
