@@ -175,7 +175,7 @@ Module TdsServer
                     Case 4 : Return CLng(r.ReadInt32())
                     Case Else : Return r.ReadInt64()
                 End Select
-            Case &HE7, &HEF
+            Case &HE7
                 Dim maximum As Integer = r.ReadUInt16()
                 r.ReadBytes(5)
                 If maximum <> &HFFFF Then
