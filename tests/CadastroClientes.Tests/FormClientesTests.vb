@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Imports CadastroClientes.CadastroDataSetTableAdapters
 
 ' The main window, as the program starts it, against the database that the program's config points at.
